@@ -58,12 +58,8 @@ Public Class collectionsForm
 
         Try
 
-            ' Names shorter than four characters make Substring throw, which is caught below. Keys
-            ' are the first four characters, so "Robert" and "Roberta" both become "Robe" and the
-            ' second Add fails as a duplicate key.
-            Dim shortNameString As String = NameString.Substring(0, 4)
-
-            mySortedList.Add(shortNameString, NameString)
+            ' The name is its own key, so only a repeated name makes Add fail.
+            mySortedList.Add(NameString, NameString)
 
         Catch ex As Exception
 
@@ -123,13 +119,13 @@ Public Class collectionsForm
 
         Try
 
-            Dim tempString As String
+            Dim tempValue As Object
 
             ' This only reads the values and leaves the table intact. Student records stored here
-            ' are not strings.
-            For Each tempString In myHashTable.Values
+            ' are listed by their ToString, the name.
+            For Each tempValue In myHashTable.Values
 
-                outputListBox.Items.Add(tempString)
+                outputListBox.Items.Add(tempValue)
 
             Next
 
@@ -293,9 +289,9 @@ Public Class collectionsForm
 
             ' A missing key gives Nothing, and adding Nothing to the ListBox throws, which is
             ' caught below.
-            Dim tempNameString As String = myHashTable(tempIDString)
+            Dim tempNameObject As Object = myHashTable(tempIDString)
 
-            outputListBox.Items.Add(tempNameString)
+            outputListBox.Items.Add(tempNameObject)
 
         Catch ex As Exception
 

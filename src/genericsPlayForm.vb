@@ -8,58 +8,63 @@ Public Class genericsPlayForm
         If Not typeListBox.SelectedIndex = -1 Then
             ' Case numbers follow the item order Integer, String, Date set in the designer, so
             ' reordering those items changes which branch runs.
-            Select Case typeListBox.SelectedIndex
-                Case 0
-                    'Here we are using the integer form because the generic
-                    'type has been recognized as an integer.
-                    Dim item1Integer As Integer
-                    Dim item2Integer As Integer
-                    Dim integerGS = New GenericSwap(Of Integer)
-                    ' Integer.Parse throws FormatException on empty or non-numeric text, before
-                    ' either box is changed.
-                    item1Integer = Integer.Parse(item1TextBox.Text)
-                    item2Integer = Integer.Parse(item2TextBox.Text)
+            Try
+                Select Case typeListBox.SelectedIndex
+                    Case 0
+                        'Here we are using the integer form because the generic
+                        'type has been recognized as an integer.
+                        Dim item1Integer As Integer
+                        Dim item2Integer As Integer
+                        Dim integerGS = New GenericSwap(Of Integer)
+                        ' Integer.Parse throws FormatException on empty or non-numeric text, which is
+                        ' reported below before either box is changed.
+                        item1Integer = Integer.Parse(item1TextBox.Text)
+                        item2Integer = Integer.Parse(item2TextBox.Text)
 
-                    ' Swap takes both arguments ByRef, so these locals come back exchanged.
-                    integerGS.Swap(item1Integer, item2Integer)
+                        ' Swap takes both arguments ByRef, so these locals come back exchanged.
+                        integerGS.Swap(item1Integer, item2Integer)
 
-                    item1TextBox.Text = item1Integer.ToString
-                    item2TextBox.Text = item2Integer.ToString
+                        item1TextBox.Text = item1Integer.ToString
+                        item2TextBox.Text = item2Integer.ToString
 
-                Case 1
-                    'Here we are using the string form because the generic
-                    'type has been recognized as a string.
+                    Case 1
+                        'Here we are using the string form because the generic
+                        'type has been recognized as a string.
 
-                    Dim item1String As String
-                    Dim item2String As String
-                    Dim stringGS = New GenericSwap(Of String)
-                    item1String = item1TextBox.Text
-                    item2String = item2TextBox.Text
+                        Dim item1String As String
+                        Dim item2String As String
+                        Dim stringGS = New GenericSwap(Of String)
+                        item1String = item1TextBox.Text
+                        item2String = item2TextBox.Text
 
-                    stringGS.Swap(item1String, item2String)
+                        stringGS.Swap(item1String, item2String)
 
-                    item1TextBox.Text = item1String
-                    item2TextBox.Text = item2String
+                        item1TextBox.Text = item1String
+                        item2TextBox.Text = item2String
 
-                Case 2
-                    'Here we are using the DateTime form because the generic
-                    'type has been recognized as a DateTime object.
+                    Case 2
+                        'Here we are using the DateTime form because the generic
+                        'type has been recognized as a DateTime object.
 
-                    Dim item1DateTime As Date
-                    Dim item2DateTime As Date
-                    Dim DateTimeGS = New GenericSwap(Of Date)
-                    ' Date.Parse reads the text with the current culture and throws on unparsable
-                    ' text.
-                    item1DateTime = Date.Parse(item1TextBox.Text)
-                    item2DateTime = Date.Parse(item2TextBox.Text)
+                        Dim item1DateTime As Date
+                        Dim item2DateTime As Date
+                        Dim DateTimeGS = New GenericSwap(Of Date)
+                        ' Date.Parse reads the text with the current culture and throws on unparsable
+                        ' text, which is reported below.
+                        item1DateTime = Date.Parse(item1TextBox.Text)
+                        item2DateTime = Date.Parse(item2TextBox.Text)
 
-                    DateTimeGS.Swap(item1DateTime, item2DateTime)
+                        DateTimeGS.Swap(item1DateTime, item2DateTime)
 
-                    ' Only the date part is written back, so any time typed is dropped.
-                    item1TextBox.Text = item1DateTime.ToShortDateString
-                    item2TextBox.Text = item2DateTime.ToShortDateString
+                        ' Only the date part is written back, so any time typed is dropped.
+                        item1TextBox.Text = item1DateTime.ToShortDateString
+                        item2TextBox.Text = item2DateTime.ToShortDateString
 
-            End Select
+                End Select
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, _
+                                MessageBoxIcon.Warning)
+            End Try
         Else
             MessageBox.Show("You must select the type of variable you " & _
                             "will be swapping.", "Select Type", _
@@ -120,10 +125,10 @@ Public Class genericsPlayForm
         If stateListBox.Items.Count <> 0 Then
             Dim removeStates As Integer
 
-            For removeStates = 0 To statesCounterInteger - 1
+            For removeStates = 0 To stateListBox.Items.Count - 1
                 stateListBox.SelectedIndex = removeStates
                 states.remove(stateListBox.SelectedItem)
-                statesCounterInteger = 0
+                statesCounterInteger -= 1
             Next
             stateListBox.Items.Clear()
         Else

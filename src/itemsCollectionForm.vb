@@ -10,15 +10,20 @@ Public Class itemsCollectionForm
     End Sub
 
     Private Sub addButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addButton.Click
-        'create a new student object
-        myStudent = New StudentClass(IDTextBox.Text, nameTextBox.Text, Decimal.Parse(GPATextBox.Text))
-        ' The list shows ToString, the name, but holds the whole StudentClass object.
-        studentListBox.Items.Add(myStudent)
-        ' clear the form
-        IDTextBox.Clear()
-        IDTextBox.Focus()
-        nameTextBox.Clear()
-        GPATextBox.Clear()
+        Try
+            'create a new student object
+            myStudent = New StudentClass(IDTextBox.Text, nameTextBox.Text, Decimal.Parse(GPATextBox.Text))
+            ' The list shows ToString, the name, but holds the whole StudentClass object.
+            studentListBox.Items.Add(myStudent)
+            ' clear the form
+            IDTextBox.Clear()
+            IDTextBox.Focus()
+            nameTextBox.Clear()
+            GPATextBox.Clear()
+        Catch ex As Exception
+            ' Decimal.Parse throws on an empty or non-numeric GPA; the form keeps what was typed.
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

@@ -19,10 +19,10 @@ Public Class CollectionsFormTests
         Return Click(form.addButton)
     End Function
 
-    Private Function View(ByVal collection As Integer) As Object()
+    Private Function View(ByVal collection As Integer) As String()
         form.collectionListBox.SelectedIndex = collection
         Assert.Empty(Click(form.viewCollectionButton))
-        Return form.outputListBox.Items.Cast(Of Object)().ToArray()
+        Return form.outputListBox.Items.Cast(Of Object)().Select(Function(item) item.ToString()).ToArray()
     End Function
 
     Private Function Store(ByVal id As String, ByVal name As String, ByVal gpa As String) As List(Of String)
@@ -59,14 +59,18 @@ Public Class CollectionsFormTests
     Public Sub HashTableListsAndFindsNameById()
         Assert.Empty(Add(2, "Ann", "7"))
         Assert.Empty(Add(2, "Bob", "8"))
-        Assert.Equal({"Ann", "Bob"}, View(2).OrderBy(Function(name) name))
+        Assert.Empty(Store("9", "Cy", "3.0"))
+        Assert.Equal({"Ann", "Bob", "Cy"}, View(2).OrderBy(Function(name) name))
         form.IDTextBox.Text = "7"
         Assert.Empty(Click(form.getItemButton))
         Assert.Equal({"Ann"}, form.outputListBox.Items.Cast(Of Object)())
+        form.IDTextBox.Text = "9"
+        Assert.Empty(Click(form.getItemButton))
+        Assert.Equal("Cy", form.outputListBox.Items(0).ToString())
     End Sub
 
     <Fact>
-    Public Sub SortedListViewsInOrderOfFirstFourLetters()
+    Public Sub SortedListViewsInNameOrder()
         For Each name In {"Zelda", "Roberta", "Adam", "Robb"}
             Assert.Empty(Add(3, name))
         Next
@@ -104,11 +108,12 @@ Public Class CollectionsFormTests
     End Sub
 
     <Fact>
-    Public Sub SortedListRefusesShortNamesAndRepeatedFirstFourLetters()
-        Assert.Single(Add(3, "Al"))
+    Public Sub SortedListRefusesOnlyARepeatedName()
+        Assert.Empty(Add(3, "Al"))
         Assert.Empty(Add(3, "Robert"))
-        Assert.Single(Add(3, "Roberta"))
-        Assert.Equal({"Robert"}, View(3))
+        Assert.Empty(Add(3, "Roberta"))
+        Assert.Single(Add(3, "Robert"))
+        Assert.Equal({"Al", "Robert", "Roberta"}, View(3))
     End Sub
 
     <Fact>

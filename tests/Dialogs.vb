@@ -24,8 +24,11 @@ Module Dialogs
                 Next
             End Sub
         closer.Start()
-        button.PerformClick()
-        closer.Dispose()
+        Try
+            button.PerformClick()
+        Finally
+            closer.Dispose()
+        End Try
         For Each openForm In opened
             openForm.Dispose()
         Next

@@ -41,19 +41,25 @@ Public Class GenericsPlayFormTests
         Assert.Empty(AddState("Utah"))
         Assert.Empty(Click(form.viewStatesButton))
         Assert.Equal({"Ohio", "Utah"}, States())
+        Assert.Empty(AddState("Iowa"))
         Assert.Empty(Click(form.clearListButton))
         Assert.Empty(States())
-        Assert.Empty(AddState("Iowa"))
         Assert.Empty(Click(form.viewStatesButton))
         Assert.Equal({"Iowa"}, States())
     End Sub
 
     <Fact>
-    Public Sub SwapWithNoTypeIsRefused()
+    Public Sub SwapWithNoTypeOrUnreadableItemsIsRefused()
         form.item1TextBox.Text = "1"
         form.item2TextBox.Text = "2"
         Assert.Equal({"Select Type: You must select the type of variable you will be swapping."}, Click(form.swapButton))
         Assert.Equal("1", form.item1TextBox.Text)
+        For Each type In {0, 2}
+            form.typeListBox.SelectedIndex = type
+            form.item1TextBox.Text = "one"
+            Assert.StartsWith("Error: ", Assert.Single(Click(form.swapButton)))
+            Assert.Equal({"one", "2"}, {form.item1TextBox.Text, form.item2TextBox.Text})
+        Next
     End Sub
 
     <Fact>

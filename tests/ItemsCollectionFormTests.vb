@@ -24,7 +24,12 @@ Public Class ItemsCollectionFormTests
     End Sub
 
     <Fact>
-    Public Sub DetailsWithNothingSelectedIsRefused()
+    Public Sub GpaThatIsNotANumberAndDetailsWithNothingSelectedAreRefused()
+        form.nameTextBox.Text = "Ann"
+        form.GPATextBox.Text = "good"
+        Assert.Single(Click(form.addButton))
+        Assert.Empty(form.studentListBox.Items)
+        Assert.Equal("good", form.GPATextBox.Text)
         Assert.Equal({"No Student Selected: You must select a student from the list to display details about that student."}, Click(form.studentDetailsButton))
     End Sub
 
