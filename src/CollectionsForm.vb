@@ -166,7 +166,7 @@ Public Class collectionsForm
 
             If collectionListBox.SelectedIndex <> -1 Then ' Verify a selection in collectionListBox
 
-                Select Case CShort(collectionListBox.SelectedIndex)
+                Select Case collectionListBox.SelectedIndex
 
                     Case 0 ' Stack
                         emptyStack()
